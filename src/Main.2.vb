@@ -1,0 +1,415 @@
+Imports System.Drawing.Imaging ' For Pixel Format Stuff
+Imports System.IO   ' For Files and Directories
+Imports System.Drawing ' For Bitmap
+Imports System.Xml
+Imports System.Security.Permissions
+Imports Microsoft.Win32.Registry ' For Retrieving Theme Colour
+Imports System.Environment ' For Special Folders
+
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        appsettings()
+
+        'Set the Title Colors on form load
+        Timer1.Enabled = True
+
+        'Sets the Default tile colours and backcolour
+        SelectedColor = Color.FromArgb(42, 41, 41)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+
+        ' Each channel is two hex digits followed by a dash, the same format BackColorCode
+        ' produces.
+        TileForecolor = "FF-FF-FF-"
+
+        Label3.ForeColor = Color.White
+        Label3.Text = Nothing
+
+        ' This string is assigned directly rather than derived from SelectedColor through
+        ' BackColorCode.
+        TileBackColor = "3D-3C-3C-"
+        TileFileExists = ""
+        WorkingOnBackup = "False"
+
+        'Disable Pin to start until select a project to pin
+        lblpinned.Visible = False
+        picpinned.Visible = False
+
+        'Sets a initial directory for new tile folder images
+        PFD.InitialDirectory = Application.StartupPath & "\Tile Images"
+
+        ' For Expander/Collapsing
+        EXP()
+
+        ' Get Backups
+        Backups()
+
+    End Sub
+
+    Sub Backups()
+
+        ' To add all Backups to Restore / Edit listbox
+        Dim RemoveRand As Integer   ' For removing Blank space after all items added to listbox
+        Dim itemname As String  ' For getting item name from file path
+        Dim TileFilePath As String  ' For FOR EACH, to get current file path
+
+        ' Sorting stays off while items are added and is switched on afterwards, so the list is
+        ' sorted once after loading.
+        ListBox1.Sorted = False ' Ensure that list box sorted is disabled
+
+        ' Every file in the folder is listed, whatever its extension. If the Backups folder is
+        ' missing, GetFiles throws and form load does not finish.
+        Dim BackupFiles() As String = Directory.GetFiles(Application.StartupPath & "\Backups") ' Gets File Path for all files with this file type
+
+        For Each TileFilePath In BackupFiles
+
+            itemname = Path.GetFileNameWithoutExtension(TileFilePath)   ' Gets Item name
+            ListBox1.Items.Add(itemname)    ' Adds item to ListBox
+
+        Next
+
+        RemoveRand = ListBox1.Items.Count - 1   ' Selects item equal to the total items - 1
+        ListBox1.Items.Remove(RemoveRand)   ' Removes item
+
+        ListBox1.Sorted = True  ' Enable sorting for alphabetical order
+
+    End Sub
+
+    'Updates the Color and Label every second (Timer set to 1 second)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+
+        'Gets the Theme color and translates it into the RGB color code
+
+        Dim colorizecolor = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "ColorizationColor", "00000000") ' Zero as default value
+        ' ColorizationColor is stored as a packed ARGB DWORD, so CInt gives the Int32 that
+        ' FromArgb expects. If the value is missing, the "00000000" default converts to 0, which
+        ' gives black.
+        Dim cl As System.Drawing.Color = System.Drawing.Color.FromArgb(CInt(colorizecolor)) ' Get the colour from windows
+
+        'Change title colouring
+        lbltitle.BackColor = Color.FromArgb(cl.R, cl.G, cl.B) ' The software colourizing
+        lbltwc.BackColor = Color.FromArgb(cl.R, cl.G, cl.B) ' The Windows colourizing
+
+    End Sub
+
+#Region "Tile Properties"
+
+    ' Sets Tile Properties
+    Private Sub btnpath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpath.Click
+
+        If optfile.Checked = True Then
+
+            ' OFD is shared with the browser picker in btncreate_Click, so its title, filter and
+            ' folder are set again before each use.
+            OFD.InitialDirectory = Environment.GetFolderPath(SpecialFolder.Desktop)
+            OFD.RestoreDirectory = False
+            OFD.Title = "Select File to attach to Tile."
+            OFD.Filter = "All files (*.*)|*.*|All files (*.*)|*.*"
+            ' FilterIndex is 1-based, so 2 selects the second filter entry.
+            OFD.FilterIndex = 2
+            If OFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtpath.Text = OFD.FileName
+            Else
+                Exit Sub
+            End If
+
+        ElseIf optdirectory.Checked = True Then
+
+            If FBD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtpath.Text = FBD.SelectedPath
+            Else
+                Exit Sub
+            End If
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Tile Images"
+
+    Private Sub btnlogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlogo.Click
+
+        ' This is reset on every click so the dialog always opens on the bundled Tile Images
+        ' folder.
+        PFD.InitialDirectory = Application.StartupPath & "\Tile Images"
+        PFD.Title = "Select Tile Image."
+        PFD.Filter = "All Images|*.bmp;*.gif;*.jpe;*.jpg;*.jpeg;*.ico;*.png;*.tif;*.tiff" _
+          & "|Bitmap Image(*.bmp)|*.bmp" _
+          & "|Gif Image(*.gif)|*.gif" _
+          & "|JPG Image(*.jpg;*.jpe;*.jpeg)|*.jpe;*.jpg;*.jpeg" _
+          & "|Icon Image(*.ico)|*.ico" _
+          & "|Png image(*.png)|*.png" _
+          & "|TIFF Image(*.tif;*.tiff)|*.tif;*.tiff"
+        PFD.FilterIndex = 1
+
+        Dim ThumbnailImage As System.Drawing.Bitmap
+
+        If PFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            ' This code gets the file path for the image and loads it into the picturebox
+            txtlogo.Text = PFD.FileName
+            ' Bitmap.FromFile keeps the image file open for as long as this Bitmap is alive.
+            ThumbnailImage = CType(Bitmap.FromFile(PFD.FileName), Bitmap)
+
+            ' A height of exactly 31 matches neither branch, so picsmall keeps whatever image it
+            ' had before.
+            If ThumbnailImage.Height > 31 Then
+                picsmall.BackgroundImageLayout = ImageLayout.Stretch
+                picsmall.BackgroundImage = ThumbnailImage
+            ElseIf ThumbnailImage.Height < 31 Then
+                picsmall.BackgroundImageLayout = ImageLayout.Center
+                picsmall.BackgroundImage = ThumbnailImage
+            End If
+
+            ' Likewise, a height of exactly 151 leaves picpreview unchanged.
+            If ThumbnailImage.Height > 151 Then
+                picpreview.BackgroundImageLayout = ImageLayout.Stretch
+                picpreview.BackgroundImage = ThumbnailImage
+            ElseIf ThumbnailImage.Height < 151 Then
+                picpreview.BackgroundImageLayout = ImageLayout.Center
+                picpreview.BackgroundImage = ThumbnailImage
+            End If
+        Else
+            Exit Sub
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Create Tile"
+
+    Private Sub btncreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncreate.Click
+
+        'Setup Tile Directory Properties and Save Tile to XML
+        'Will ask for Apps Directory Path
+        Try
+
+            ' In VB, comparing a String with = Nothing treats Nothing as "", so an empty text box
+            ' matches here.
+            If txtname.Text = Nothing Then
+                MsgBox("Please insert a Display Name")
+                Exit Sub
+            ElseIf txtpath.Text = Nothing Then
+                MsgBox("You must enter a File\Directory path")
+                Exit Sub
+            End If
+
+            'Choose Image Colour
+            If txtlogo.Text = Nothing Then
+                ' With no image chosen, CheckBox2 is forced on before the tile is built.
+                CheckBox2.Checked = True
+            End If
+
+        Catch ex As Exception
+            MsgBox("Error generating Tile!")
+        End Try
+
+        'Set the Browser Path
+        Try
+
+            If optweb.Checked = True Then
+                ' RestoreDirectory is not set here, so it keeps whatever value the file picker
+                ' last gave it.
+                OFD.InitialDirectory = Environment.GetFolderPath(SpecialFolder.ProgramFiles)
+                OFD.Title = "Select Browser to launch Webpage"
+                OFD.Filter = "Browser (*.exe)|*.exe|Browser (*.exe)|*.exe"
+                OFD.FilterIndex = 2
+                If OFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    TheBrowser = OFD.FileName()
+
+                Else
+                    MsgBox("You must choose a Browser to launch the webpage! Tile creation has been cancelled.")
+                    ' Leaving here skips both the backup removal and CreateTile, so nothing is
+                    ' changed on disk.
+                    Exit Sub
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+        'Backup Stuff
+        Try
+
+            If WorkingOnBackup = "True" Then
+                ' If opening backup, delete original file if it exists
+                If TileFileExists IsNot Nothing Then
+
+                    If Directory.Exists(TileFileExists) Then
+                        ' The True argument deletes the folder recursively, with all its contents.
+                        Directory.Delete(TileFileExists, True)
+                    End If
+
+                    ' This path is rebuilt from the current display name, so only a shortcut under
+                    ' that exact name is removed.
+                    If File.Exists(Environment.GetFolderPath(SpecialFolder.Programs) & "\" & txtname.Text & " - Modern Tile Maker Generated.lnk") Then
+                        File.Delete(Environment.GetFolderPath(SpecialFolder.Programs) & "\" & txtname.Text & " - Modern Tile Maker Generated.lnk")
+                    End If
+
+                    ' The backup file is matched by the current display name in the same way.
+                    If File.Exists(Application.StartupPath & "\Backups\" & txtname.Text & ".txt") Then
+                        File.Delete(Application.StartupPath & "\Backups\" & txtname.Text & ".txt")
+                    End If
+
+                End If
+            End If
+        Catch ex As Exception
+            ' Tile creation still continues after this message.
+            MsgBox("The current Tile exists but the application was unable to remove it to update new Tile!")
+        End Try
+
+
+        'Create Tile
+        CreateTile()
+
+    End Sub
+
+    Private Sub thumbpicker_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumbpicker.Click
+
+        Dim colourpicker As New ColorDialog()
+
+        If colourpicker.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            picpreview.BackColor = colourpicker.Color
+            picsmall.BackColor = colourpicker.Color
+            SelectedColor = colourpicker.Color
+            ' The channels pass through strings and are converted back with CInt. Their 0–255
+            ' range always fits.
+            RCode = CStr(SelectedColor.R)
+            GCode = CStr(SelectedColor.G)
+            BCode = CStr(SelectedColor.B)
+            BackColorCode(RCode, GCode, BCode)
+        Else
+            Exit Sub
+        End If
+
+
+    End Sub
+
+    ' Used to send the hex code to the tile properties
+    Sub BackColorCode(ByVal R As String, ByVal G As String, ByVal B As String)
+
+        ' The colour comes from FromArgb, so it is never a named colour and ToHtml returns
+        ' "#RRGGBB". That fixed six-digit form is what the Substring calls below rely on.
+        HTMLPreCode = ColorTranslator.ToHtml(Color.FromArgb(CInt(R), CInt(G), CInt(B)))
+        HTMLPreCode = HTMLPreCode.Replace("#", "")
+
+        'Carries the new string
+        Dim Red As String = HTMLPreCode.Substring(0, 2) ' Takes 2 characters from string (index, length)
+        Dim Green As String = HTMLPreCode.Substring(2, 2)
+        Dim Blue As String = HTMLPreCode.Substring(4, 2)
+
+        ' For example, (42, 41, 41) gives "#2A2929", which becomes "2A-29-29-". This is the same
+        ' two-digits-plus-dash format as TileForecolor.
+        TileBackColor = Red & "-" & Green & "-" & Blue & "-"
+
+    End Sub
+
+    ' These buttons control the preselected tile colours and backgrounds
+    Private Sub thumb1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb1.Click
+        ' This sets TileBackColor directly and leaves SelectedColor as it was.
+        TileBackColor = "FF-FF-FF-"
+        picpreview.BackColor = Color.White
+        picsmall.BackColor = Color.White
+    End Sub
+    Private Sub thumb2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb2.Click
+
+        SelectedColor = Color.FromArgb(42, 41, 41)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+
+    End Sub
+    Private Sub thumb3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb3.Click
+        ' As with thumb1, SelectedColor is not updated here.
+        TileBackColor = "00-00-00-"
+        picpreview.BackColor = Color.Black
+        picsmall.BackColor = Color.Black
+    End Sub
+    Private Sub thumb4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb4.Click
+
+        SelectedColor = Color.FromArgb(99, 47, 0)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb5.Click
+        SelectedColor = Color.FromArgb(176, 30, 0)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb6.Click
+        SelectedColor = Color.FromArgb(174, 17, 61)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb7.Click
+        SelectedColor = Color.FromArgb(255, 29, 119)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb8.Click
+        SelectedColor = Color.FromArgb(255, 118, 188)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb9.Click
+        SelectedColor = Color.FromArgb(244, 242, 0)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb10.Click
+        SelectedColor = Color.FromArgb(225, 183, 0)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+    Private Sub thumb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumb11.Click
+        SelectedColor = Color.FromArgb(255, 152, 29)
+        RCode = CStr(SelectedColor.R)
+        GCode = CStr(SelectedColor.G)
+        BCode = CStr(SelectedColor.B)
+        BackColorCode(RCode, GCode, BCode)
+        picpreview.BackColor = SelectedColor
+        picsmall.BackColor = SelectedColor
+    End Sub
+
+#End Region
+
+End Class
