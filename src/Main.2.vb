@@ -11,7 +11,7 @@ Partial Public Class Main
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        appsettings()
+        AppSettings.Load()
 
         'Set the Title Colors on form load
         Timer1.Enabled = True
@@ -28,9 +28,8 @@ Partial Public Class Main
         Label3.ForeColor = Color.White
         Label3.Text = Nothing
 
-        ' This string is assigned directly rather than derived from SelectedColor through
-        ' BackColorCode.
-        TileBackColor = "3D-3C-3C-"
+        ' The code of the colour the preview shows, "2A-29-29-".
+        BackColorCode(SelectedColor.R, SelectedColor.G, SelectedColor.B)
         TileFileExists = ""
         WorkingOnBackup = "False"
 
@@ -60,8 +59,8 @@ Partial Public Class Main
         ' sorted once after loading.
         ListBox1.Sorted = False ' Ensure that list box sorted is disabled
 
-        ' Every file in the folder is listed, whatever its extension. If the Backups folder is
-        ' missing, GetFiles throws and form load does not finish.
+        ' Every file in the folder is listed, whatever its extension. AppSettings.Load makes the
+        ' Backups folder when it is missing.
         Dim BackupFiles() As String = Directory.GetFiles(Application.StartupPath & "\Backups") ' Gets File Path for all files with this file type
 
         For Each TileFilePath In BackupFiles
@@ -76,6 +75,11 @@ Partial Public Class Main
 
         ListBox1.Sorted = True  ' Enable sorting for alphabetical order
 
+    End Sub
+
+    ' The collapsed size shows every control but the spare TextBox1 to its right.
+    Sub EXP()
+        Me.ClientSize = New Size(700, 527)
     End Sub
 
     'Updates the Color and Label every second (Timer set to 1 second)
@@ -147,35 +151,39 @@ Partial Public Class Main
           & "|TIFF Image(*.tif;*.tiff)|*.tif;*.tiff"
         PFD.FilterIndex = 1
 
-        Dim ThumbnailImage As System.Drawing.Bitmap
-
         If PFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             ' This code gets the file path for the image and loads it into the picturebox
             txtlogo.Text = PFD.FileName
-            ' Bitmap.FromFile keeps the image file open for as long as this Bitmap is alive.
-            ThumbnailImage = CType(Bitmap.FromFile(PFD.FileName), Bitmap)
-
-            ' A height of exactly 31 matches neither branch, so picsmall keeps whatever image it
-            ' had before.
-            If ThumbnailImage.Height > 31 Then
-                picsmall.BackgroundImageLayout = ImageLayout.Stretch
-                picsmall.BackgroundImage = ThumbnailImage
-            ElseIf ThumbnailImage.Height < 31 Then
-                picsmall.BackgroundImageLayout = ImageLayout.Center
-                picsmall.BackgroundImage = ThumbnailImage
-            End If
-
-            ' Likewise, a height of exactly 151 leaves picpreview unchanged.
-            If ThumbnailImage.Height > 151 Then
-                picpreview.BackgroundImageLayout = ImageLayout.Stretch
-                picpreview.BackgroundImage = ThumbnailImage
-            ElseIf ThumbnailImage.Height < 151 Then
-                picpreview.BackgroundImageLayout = ImageLayout.Center
-                picpreview.BackgroundImage = ThumbnailImage
-            End If
+            ShowTileImage(PFD.FileName)
         Else
             Exit Sub
+        End If
+
+    End Sub
+
+    ' Shows the tile image in the small and the large preview
+    Sub ShowTileImage(ByVal FileName As String)
+
+        Dim ThumbnailImage As System.Drawing.Bitmap
+
+        ' Bitmap.FromFile keeps the image file open for as long as this Bitmap is alive.
+        ThumbnailImage = CType(Bitmap.FromFile(FileName), Bitmap)
+
+        If ThumbnailImage.Height > 31 Then
+            picsmall.BackgroundImageLayout = ImageLayout.Stretch
+            picsmall.BackgroundImage = ThumbnailImage
+        Else
+            picsmall.BackgroundImageLayout = ImageLayout.Center
+            picsmall.BackgroundImage = ThumbnailImage
+        End If
+
+        If ThumbnailImage.Height > 151 Then
+            picpreview.BackgroundImageLayout = ImageLayout.Stretch
+            picpreview.BackgroundImage = ThumbnailImage
+        Else
+            picpreview.BackgroundImageLayout = ImageLayout.Center
+            picpreview.BackgroundImage = ThumbnailImage
         End If
 
     End Sub

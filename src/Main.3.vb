@@ -402,5 +402,32 @@ Partial Public Class Main
             chkadmin.Enabled = True
         End If
     End Sub
+    Private Sub optweb_CheckedChanged(sender As Object, e As EventArgs) Handles optweb.CheckedChanged
+        If txtpath.Text IsNot Nothing Then txtpath.Text = Nothing
+
+        ' A web page opens in a browser, so it has no admin setting either.
+        If optweb.Checked = True Then
+            chkadmin.Checked = False
+            chkadmin.Enabled = False
+        End If
+    End Sub
+    Private Sub chkname_CheckedChanged(sender As Object, e As EventArgs) Handles chkname.CheckedChanged
+        ' The preview shows the display name only while it is to be shown on the tile.
+        Label3.Visible = chkname.Checked
+    End Sub
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        OpenPage(AppSettings.DonatePage)
+    End Sub
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click, lbltwc.Click
+        OpenPage(AppSettings.MakerPage)
+    End Sub
+    Sub OpenPage(ByVal Page As String)
+        ' The page opens in the default browser; without one the user is told so.
+        Try
+            Process.Start(Page)
+        Catch ex As Exception
+            MsgBox("Unable to open " & Page)
+        End Try
+    End Sub
 
 End Class
