@@ -280,6 +280,148 @@ Partial Public Class Main
 
     End Sub
 
+    ' The tile's folder with its image and visual elements, its Start menu shortcut and its backup
+    Sub CreateTile()
+
+        Try
+
+            Dim TileFolder As String = Application.StartupPath & "\Tiles\" & txtname.Text
+            Directory.CreateDirectory(TileFolder)
+
+            ' The tile image, drawn as the preview shows it. GDI+ is given streams, not paths.
+            ThePNG = TileFolder & "\" & txtname.Text & ".png"
+            Using TileImage As New Bitmap(150, 150, PixelFormat.Format32bppArgb)
+                Using TileGraphics As Graphics = Graphics.FromImage(TileImage)
+                    TileGraphics.Clear(CodeToColor(TileBackColor))
+                    If txtlogo.Text <> Nothing Then
+                        Using LogoStream As New FileStream(txtlogo.Text, FileMode.Open, FileAccess.Read), Logo As Image = Image.FromStream(LogoStream)
+                            If Logo.Height > 150 Then
+                                TileGraphics.DrawImage(Logo, 0, 0, 150, 150)
+                            Else
+                                TileGraphics.DrawImage(Logo, (150 - Logo.Width) \ 2, (150 - Logo.Height) \ 2, Logo.Width, Logo.Height)
+                            End If
+                        End Using
+                    End If
+                    If chkname.Checked Then
+                        Using TextBrush As New SolidBrush(CodeToColor(TileForecolor)), Bottom As New StringFormat With {.LineAlignment = StringAlignment.Far}
+                            TileGraphics.DrawString(Label3.Text, Label3.Font, TextBrush, New RectangleF(0, 0, 150, 150), Bottom)
+                        End Using
+                    End If
+                End Using
+                Using PNGStream As New FileStream(ThePNG, FileMode.Create)
+                    TileImage.Save(PNGStream, ImageFormat.Png)
+                End Using
+            End Using
+
+            ' The visual elements: the name is in the image, the background is the tile colour
+            HTMLCode = "#" & TileBackColor.Replace("-", "")
+            Using Manifest As XmlWriter = XmlWriter.Create(TileFolder & "\" & txtname.Text & ".VisualElementsManifest.xml", New XmlWriterSettings With {.Indent = True})
+                Manifest.WriteStartElement("Application")
+                Manifest.WriteStartElement("VisualElements")
+                Manifest.WriteAttributeString("ShowNameOnSquare150x150Logo", "off")
+                Manifest.WriteAttributeString("Square150x150Logo", Path.GetFileName(ThePNG))
+                Manifest.WriteAttributeString("Square70x70Logo", Path.GetFileName(ThePNG))
+                Manifest.WriteAttributeString("ForegroundText", "light")
+                Manifest.WriteAttributeString("BackgroundColor", HTMLCode)
+                Manifest.WriteEndElement()
+                Manifest.WriteEndElement()
+            End Using
+
+            ' The Start menu shortcut. A web page is opened by the chosen browser.
+            Dim Shortcut = CreateObject("WScript.Shell").CreateShortcut(TileShortcut())
+            If optweb.Checked = True Then
+                Shortcut.TargetPath = TheBrowser
+                Shortcut.Arguments = txtpath.Text
+            Else
+                Shortcut.TargetPath = txtpath.Text
+            End If
+            Shortcut.Save()
+
+            ' Run as administrator is the RunAsUser bit of the saved shortcut's LinkFlags
+            If chkadmin.Checked = True Then
+                Dim LinkBytes() As Byte = File.ReadAllBytes(TileShortcut())
+                LinkBytes(21) = LinkBytes(21) Or &H20
+                File.WriteAllBytes(TileShortcut(), LinkBytes)
+            End If
+
+            ' The backup, one value a line, read again by ListBox1_Click
+            Dim TileKind As String = If(optweb.Checked, "Web", If(optdirectory.Checked, "Directory", "File"))
+            File.WriteAllLines(Application.StartupPath & "\Backups\" & txtname.Text & ".txt", New String() {txtname.Text, txtpath.Text, txtlogo.Text, TileKind, chkadmin.Checked, chkname.Checked, CheckBox2.Checked, TileBackColor, TileForecolor, TheBrowser})
+
+            If Not ListBox1.Items.Contains(txtname.Text) Then ListBox1.Items.Add(txtname.Text)
+            lblpinned.Visible = False
+            picpinned.Visible = False
+            WorkingOnBackup = "False"
+
+        Catch ex As Exception
+            MsgBox("Error generating Tile!")
+        End Try
+
+    End Sub
+
+    ' The Start menu shortcut of the tile named in txtname
+    Function TileShortcut() As String
+        Return Environment.GetFolderPath(SpecialFolder.Programs) & "\" & txtname.Text & " - Modern Tile Maker Generated.lnk"
+    End Function
+
+    ' Turns a colour code such as "2A-29-29-" back into its colour
+    Function CodeToColor(ByVal Code As String) As Color
+        Return ColorTranslator.FromHtml("#" & Code.Replace("-", ""))
+    End Function
+
+    ' Opens a created tile from its backup to edit it
+    Private Sub ListBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.Click
+
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
+
+        Try
+
+            Dim Backup() As String = File.ReadAllLines(Application.StartupPath & "\Backups\" & ListBox1.SelectedItem & ".txt")
+
+            txtname.Text = Backup(0)
+            ' Changing the kind clears the path, so the path comes after it
+            Select Case Backup(3)
+                Case "Web" : optweb.Checked = True
+                Case "Directory" : optdirectory.Checked = True
+                Case Else : optfile.Checked = True
+            End Select
+            txtpath.Text = Backup(1)
+            chkadmin.Checked = Backup(4)
+            chkname.Checked = Backup(5)
+            CheckBox2.Checked = Backup(6)
+            txtlogo.Text = Backup(2)
+            If txtlogo.Text <> Nothing Then ShowTileImage(txtlogo.Text)
+
+            TileBackColor = Backup(7)
+            picpreview.BackColor = CodeToColor(TileBackColor)
+            picsmall.BackColor = CodeToColor(TileBackColor)
+            TileForecolor = Backup(8)
+            Label3.ForeColor = CodeToColor(TileForecolor)
+            TheBrowser = Backup(9)
+
+            ' Pinning again replaces this tile
+            WorkingOnBackup = "True"
+            TileFileExists = Application.StartupPath & "\Tiles\" & txtname.Text
+
+            lblpinned.Visible = Not File.Exists(TileShortcut())
+            picpinned.Visible = Not File.Exists(TileShortcut())
+
+        Catch ex As Exception
+            MsgBox("Unable to open the Tile backup!")
+        End Try
+
+    End Sub
+
+    ' The Start screen reads a tile again when its shortcut changes
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+
+        Dim Programs As String = Environment.GetFolderPath(SpecialFolder.Programs) & "\"
+        For Each Shortcut As String In Directory.GetFiles(Programs, "* - Modern Tile Maker Generated.lnk")
+            File.SetLastWriteTime(Programs & Path.GetFileName(Shortcut), Now)
+        Next
+
+    End Sub
+
     Private Sub thumbpicker_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumbpicker.Click
 
         Dim colourpicker As New ColorDialog()

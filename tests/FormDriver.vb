@@ -22,4 +22,24 @@ Module FormDriver
         Raise(Target, "OnClick")
     End Sub
 
+    ' Clicks Target and closes the message box that its handler shows: returns the message, or
+    ' Nothing when none was shown. Mono's message box keeps its message in msgbox_text.
+    Function ClickPastMessage(ByVal Target As Control) As String
+        Dim Message As String = Nothing
+        Using Closer As New Timer With {.Interval = 50}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Box As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                            Dim Text = Box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                            If Text IsNot Nothing Then
+                                                Message = Text.GetValue(Box)
+                                                Box.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            Closer.Start()
+            Click(Target)
+        End Using
+        Return Message
+    End Function
+
 End Module
