@@ -390,6 +390,8 @@ Partial Public Class Main
             chkname.Checked = Backup(5)
             CheckBox2.Checked = Backup(6)
             txtlogo.Text = Backup(2)
+            picpreview.BackgroundImage = Nothing
+            picsmall.BackgroundImage = Nothing
             If txtlogo.Text <> Nothing Then ShowTileImage(txtlogo.Text)
 
             TileBackColor = Backup(7)
