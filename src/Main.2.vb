@@ -406,7 +406,7 @@ Partial Public Class Main
             TileFileExists = Application.StartupPath & "\Tiles\" & txtname.Text
 
             lblpinned.Visible = Not File.Exists(TileShortcut())
-            picpinned.Visible = Not File.Exists(TileShortcut())
+            picpinned.Visible = lblpinned.Visible
 
         Catch ex As Exception
             MsgBox("Unable to open the Tile backup!")
