@@ -328,7 +328,8 @@ Partial Public Class Main
             End Using
 
             ' The Start menu shortcut. A web page is opened by the chosen browser.
-            Dim Shortcut = CreateObject("WScript.Shell").CreateShortcut(TileShortcut())
+            Dim ShortcutPath As String = TileShortcut()
+            Dim Shortcut = CreateObject("WScript.Shell").CreateShortcut(ShortcutPath)
             If optweb.Checked = True Then
                 Shortcut.TargetPath = TheBrowser
                 Shortcut.Arguments = txtpath.Text
@@ -339,9 +340,9 @@ Partial Public Class Main
 
             ' Run as administrator is the RunAsUser bit of the saved shortcut's LinkFlags
             If chkadmin.Checked = True Then
-                Dim LinkBytes() As Byte = File.ReadAllBytes(TileShortcut())
+                Dim LinkBytes() As Byte = File.ReadAllBytes(ShortcutPath)
                 LinkBytes(21) = LinkBytes(21) Or &H20
-                File.WriteAllBytes(TileShortcut(), LinkBytes)
+                File.WriteAllBytes(ShortcutPath, LinkBytes)
             End If
 
             ' The backup, one value a line, read again by ListBox1_Click
@@ -405,8 +406,9 @@ Partial Public Class Main
             WorkingOnBackup = "True"
             TileFileExists = Application.StartupPath & "\Tiles\" & txtname.Text
 
-            lblpinned.Visible = Not File.Exists(TileShortcut())
-            picpinned.Visible = lblpinned.Visible
+            Dim Pinned As Boolean = File.Exists(TileShortcut())
+            lblpinned.Visible = Not Pinned
+            picpinned.Visible = Not Pinned
 
         Catch ex As Exception
             MsgBox("Unable to open the Tile backup!")
