@@ -353,6 +353,7 @@ Partial Public Class Main
         Dim SelStart As Integer = txtname.SelectionStart
 
         Dim modified As Boolean = False
+        Dim RemovedBeforeCaret As Integer = 0
         ' The loop reads txtname.Text, which stays unchanged until after the loop, so the indices
         ' stay valid while input shrinks. Replace strips every copy of a rejected character at
         ' once.
@@ -361,6 +362,7 @@ Partial Public Class Main
             If (AppSettings.ValidChars.Contains(CharAt) = False) Then
                 input = input.Replace(CharAt, String.Empty)
                 modified = True
+                If i < SelStart Then RemovedBeforeCaret += 1
             End If
         Next
 
@@ -373,9 +375,8 @@ Partial Public Class Main
             ' The caret is restored after the assignment, because setting Text moves it.
             Me.txtname.Select(SelStart, 0)
         Else
-            ' Moving back one place assumes exactly one character was removed before the caret, as
-            ' when a single invalid key is typed.
-            Me.txtname.Select((SelStart - 1), 0)
+            ' The caret moves back one place for each character removed before it.
+            Me.txtname.Select((SelStart - RemovedBeforeCaret), 0)
         End If
     End Sub
     Private Sub optfile_CheckedChanged(sender As Object, e As EventArgs) Handles optfile.CheckedChanged
