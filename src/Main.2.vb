@@ -167,8 +167,10 @@ Partial Public Class Main
 
         Dim ThumbnailImage As System.Drawing.Bitmap
 
-        ' Bitmap.FromFile keeps the image file open for as long as this Bitmap is alive.
+        ' Bitmap.FromFile keeps the image file open for as long as this Bitmap is alive, so the
+        ' image it replaces is disposed.
         ThumbnailImage = CType(Bitmap.FromFile(FileName), Bitmap)
+        If picsmall.BackgroundImage IsNot Nothing Then picsmall.BackgroundImage.Dispose()
 
         If ThumbnailImage.Height > 31 Then
             picsmall.BackgroundImageLayout = ImageLayout.Stretch
@@ -391,6 +393,7 @@ Partial Public Class Main
             chkname.Checked = Backup(5)
             CheckBox2.Checked = Backup(6)
             txtlogo.Text = Backup(2)
+            If picsmall.BackgroundImage IsNot Nothing Then picsmall.BackgroundImage.Dispose()
             picpreview.BackgroundImage = Nothing
             picsmall.BackgroundImage = Nothing
             If txtlogo.Text <> Nothing Then ShowTileImage(txtlogo.Text)

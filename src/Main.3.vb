@@ -336,6 +336,7 @@ Partial Public Class Main
         ' re-enables the controls and does not restore them.
         If CheckBox2.Checked Then
             txtlogo.Text = ""
+            If picsmall.BackgroundImage IsNot Nothing Then picsmall.BackgroundImage.Dispose()
             picpreview.BackgroundImage = Nothing
             picsmall.BackgroundImage = Nothing
 
