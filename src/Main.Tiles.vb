@@ -30,7 +30,7 @@ Partial Public Class Main
 
         ' The code of the colour the preview shows, "2A-29-29-".
         BackColorCode(SelectedColor.R, SelectedColor.G, SelectedColor.B)
-        TileFileExists = ""
+        OpenedTileFolder = ""
         WorkingOnBackup = "False"
 
         'Disable Pin to start until select a project to pin
@@ -251,11 +251,11 @@ Partial Public Class Main
 
             If WorkingOnBackup = "True" Then
                 ' If opening backup, delete original file if it exists
-                If TileFileExists IsNot Nothing Then
+                If OpenedTileFolder IsNot Nothing Then
 
-                    If Directory.Exists(TileFileExists) Then
+                    If Directory.Exists(OpenedTileFolder) Then
                         ' The True argument deletes the folder recursively, with all its contents.
-                        Directory.Delete(TileFileExists, True)
+                        Directory.Delete(OpenedTileFolder, True)
                     End If
 
                     ' This path is rebuilt from the current display name, so only a shortcut under
@@ -407,7 +407,7 @@ Partial Public Class Main
 
             ' Pinning again replaces this tile
             WorkingOnBackup = "True"
-            TileFileExists = Application.StartupPath & "\Tiles\" & txtname.Text
+            OpenedTileFolder = Application.StartupPath & "\Tiles\" & txtname.Text
 
             Dim Pinned As Boolean = File.Exists(TileShortcut())
             lblpinned.Visible = Not Pinned

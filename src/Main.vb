@@ -15,7 +15,7 @@ Partial Public Class Main
 
     Public ThePNG As String
 
-    Public TileFileExists As String
+    Public OpenedTileFolder As String
 
     ''' <summary>
     ''' Designer controls stay Nothing until InitializeComponent runs, so it must come first here.
