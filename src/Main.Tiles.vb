@@ -41,7 +41,7 @@ Partial Public Class Main
         PFD.InitialDirectory = Application.StartupPath & "\Tile Images"
 
         ' For Expander/Collapsing
-        EXP()
+        Collapse()
 
         ' Get Backups
         Backups()
@@ -78,7 +78,7 @@ Partial Public Class Main
     End Sub
 
     ' The collapsed size shows every control but the spare TextBox1 to its right.
-    Sub EXP()
+    Sub Collapse()
         Me.ClientSize = New Size(700, 527)
     End Sub
 
