@@ -51,7 +51,7 @@ Partial Public Class Main
     Sub Backups()
 
         ' To add all Backups to Restore / Edit listbox
-        Dim RemoveRand As Integer   ' For removing Blank space after all items added to listbox
+        Dim LastIndex As Integer   ' For removing Blank space after all items added to listbox
         Dim itemname As String  ' For getting item name from file path
         Dim TileFilePath As String  ' For FOR EACH, to get current file path
 
@@ -70,8 +70,8 @@ Partial Public Class Main
 
         Next
 
-        RemoveRand = ListBox1.Items.Count - 1   ' Selects item equal to the total items - 1
-        ListBox1.Items.Remove(RemoveRand)   ' Removes item
+        LastIndex = ListBox1.Items.Count - 1   ' Selects item equal to the total items - 1
+        ListBox1.Items.Remove(LastIndex)   ' Removes item
 
         ListBox1.Sorted = True  ' Enable sorting for alphabetical order
 
