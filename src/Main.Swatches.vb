@@ -130,12 +130,12 @@ Partial Public Class Main
         ' are turned back into integers implicitly.
         HTMLPreCodeF = ColorTranslator.ToHtml(Color.FromArgb(R, G, B))
         HTMLPreCodeF = HTMLPreCodeF.Replace("#", "")
-        Dim HTMLBaseF As String = HTMLPreCodeF.Substring(0, 2)
-        Dim HTMLBase2F As String = HTMLPreCodeF.Substring(2, 2)
-        Dim HTMLBase3F As String = HTMLPreCodeF.Substring(4, 2)
+        Dim Red As String = HTMLPreCodeF.Substring(0, 2)
+        Dim Green As String = HTMLPreCodeF.Substring(2, 2)
+        Dim Blue As String = HTMLPreCodeF.Substring(4, 2)
         ' Worked example: (141, 24, 200) gives "#8D18C8", then "8D18C8", then "8D-18-C8-". Every
         ' entry, including the hard-coded black and white, keeps the trailing dash.
-        AppSettings.TileForecolor = HTMLBaseF + "-" + HTMLBase2F + "-" + HTMLBase3F + "-"
+        AppSettings.TileForecolor = Red + "-" + Green + "-" + Blue + "-"
     End Sub
     Private Sub txt20_Click(sender As Object, e As EventArgs) Handles txt20.Click
         SelectedColor = Color.FromArgb(141, 24, 200)
