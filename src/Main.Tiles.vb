@@ -9,7 +9,7 @@ Imports System.Environment ' For Special Folders
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         AppSettings.Load()
 
