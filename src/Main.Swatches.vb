@@ -140,7 +140,7 @@ Partial Public Class Main
     Private Sub txt20_Click(sender As Object, e As EventArgs) Handles txt20.Click
         SelectedColor = Color.FromArgb(141, 24, 200)
 
-        Label3.ForeColor = Color.FromArgb(141, 24, 200)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -151,7 +151,7 @@ Partial Public Class Main
     Private Sub txt19_Click(sender As Object, e As EventArgs) Handles txt19.Click
         SelectedColor = Color.FromArgb(114, 0, 172)
 
-        Label3.ForeColor = Color.FromArgb(114, 0, 172)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -162,7 +162,7 @@ Partial Public Class Main
     Private Sub txt18_Click(sender As Object, e As EventArgs) Handles txt18.Click
         SelectedColor = Color.FromArgb(0, 106, 193)
 
-        Label3.ForeColor = Color.FromArgb(0, 106, 193)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -172,7 +172,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt17_Click(sender As Object, e As EventArgs) Handles txt17.Click
         SelectedColor = Color.FromArgb(38, 115, 236)
-        Label3.ForeColor = Color.FromArgb(38, 115, 236)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -182,7 +182,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt16_Click(sender As Object, e As EventArgs) Handles txt16.Click
         SelectedColor = Color.FromArgb(0, 164, 164)
-        Label3.ForeColor = Color.FromArgb(0, 164, 164)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -192,7 +192,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt15_Click(sender As Object, e As EventArgs) Handles txt15.Click
         SelectedColor = Color.FromArgb(0, 216, 204)
-        Label3.ForeColor = Color.FromArgb(0, 216, 204)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -202,7 +202,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt14_Click(sender As Object, e As EventArgs) Handles txt14.Click
         SelectedColor = Color.FromArgb(25, 153, 0)
-        Label3.ForeColor = Color.FromArgb(25, 153, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -212,7 +212,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt13_Click(sender As Object, e As EventArgs) Handles txt13.Click
         SelectedColor = Color.FromArgb(145, 209, 0)
-        Label3.ForeColor = Color.FromArgb(145, 209, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -222,7 +222,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt12_Click(sender As Object, e As EventArgs) Handles txt12.Click
         SelectedColor = Color.FromArgb(255, 125, 35)
-        Label3.ForeColor = Color.FromArgb(255, 125, 35)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -232,7 +232,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt11_Click(sender As Object, e As EventArgs) Handles txt11.Click
         SelectedColor = Color.FromArgb(255, 152, 29)
-        Label3.ForeColor = Color.FromArgb(255, 152, 29)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -242,7 +242,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt10_Click(sender As Object, e As EventArgs) Handles txt10.Click
         SelectedColor = Color.FromArgb(225, 183, 0)
-        Label3.ForeColor = Color.FromArgb(225, 183, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -252,7 +252,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt9_Click(sender As Object, e As EventArgs) Handles txt9.Click
         SelectedColor = Color.FromArgb(244, 242, 0)
-        Label3.ForeColor = Color.FromArgb(244, 242, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -262,7 +262,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt8_Click(sender As Object, e As EventArgs) Handles txt8.Click
         SelectedColor = Color.FromArgb(255, 118, 188)
-        Label3.ForeColor = Color.FromArgb(255, 118, 188)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -272,7 +272,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt7_Click(sender As Object, e As EventArgs) Handles txt7.Click
         SelectedColor = Color.FromArgb(255, 29, 119)
-        Label3.ForeColor = Color.FromArgb(255, 29, 119)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -282,7 +282,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt6_Click(sender As Object, e As EventArgs) Handles txt6.Click
         SelectedColor = Color.FromArgb(174, 17, 61)
-        Label3.ForeColor = Color.FromArgb(174, 17, 61)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -292,7 +292,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt5_Click(sender As Object, e As EventArgs) Handles txt5.Click
         SelectedColor = Color.FromArgb(176, 30, 0)
-        Label3.ForeColor = Color.FromArgb(176, 30, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -302,7 +302,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt4_Click(sender As Object, e As EventArgs) Handles txt4.Click
         SelectedColor = Color.FromArgb(99, 47, 0)
-        Label3.ForeColor = Color.FromArgb(99, 47, 0)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
@@ -318,7 +318,7 @@ Partial Public Class Main
     End Sub
     Private Sub txt2_Click(sender As Object, e As EventArgs) Handles txt2.Click
         SelectedColor = Color.FromArgb(42, 41, 41)
-        Label3.ForeColor = Color.FromArgb(42, 41, 41)
+        Label3.ForeColor = SelectedColor
         RCode = SelectedColor.R
         GCode = SelectedColor.G
         BCode = SelectedColor.B
