@@ -424,6 +424,8 @@ Partial Public Class Main
 
         Dim Programs As String = Environment.GetFolderPath(SpecialFolder.Programs) & "\"
         For Each Shortcut As String In Directory.GetFiles(Programs, "* - Modern Tile Maker Generated.lnk")
+            ' Joined again by name: off Windows the Programs folder is empty, and the paths found in
+            ' "\" begin "\\", which reads as a network share.
             File.SetLastWriteTime(Programs & Path.GetFileName(Shortcut), Now)
         Next
 
